@@ -1,0 +1,76 @@
+Namespace ___codefort
+Partial Public NotInheritable Class MainForm
+	Inherits Form
+
+	Friend WithEvents StatusLabel As DoubleBufferedLabel
+	Friend WithEvents NameBox As DoubleBufferedPanel
+	Friend WithEvents EmailBox As DoubleBufferedPanel
+	Friend WithEvents PhoneBox As DoubleBufferedPanel
+	Friend WithEvents TitleLabel As DoubleBufferedLabel
+	Friend WithEvents AddressBox As DoubleBufferedPanel
+	Friend WithEvents CityBox As DoubleBufferedPanel
+	Friend WithEvents ZipBox As DoubleBufferedPanel
+	Friend WithEvents RegionList As DoubleBufferedPictureBox
+	Friend WithEvents CountryBox As DoubleBufferedPanel
+	Friend WithEvents DepartmentList As DoubleBufferedPictureBox
+	Friend WithEvents CompanyBox As DoubleBufferedPanel
+	Friend WithEvents RoleList As DoubleBufferedPictureBox
+	Friend WithEvents HeaderLabel As DoubleBufferedLabel
+	Friend WithEvents NoteBox As DoubleBufferedPanel
+	Friend WithEvents MemoBox As DoubleBufferedPanel
+	Friend WithEvents FaxBox As DoubleBufferedPanel
+	Friend WithEvents GroupList As DoubleBufferedPictureBox
+	Friend WithEvents WebsiteBox As DoubleBufferedPanel
+	Friend WithEvents MobileBox As DoubleBufferedPanel
+	Friend WithEvents PagerBox As DoubleBufferedPanel
+	Friend WithEvents ReferenceBox As DoubleBufferedPanel
+	Friend WithEvents FooterLabel As DoubleBufferedLabel
+	Friend WithEvents TagBox As DoubleBufferedPanel
+	Friend WithEvents KeywordBox As DoubleBufferedPanel
+	Friend WithEvents ProjectBox As DoubleBufferedPanel
+	Friend WithEvents TaskBox As DoubleBufferedPanel
+	Friend WithEvents OwnerBox As DoubleBufferedPanel
+	Friend WithEvents ManagerBox As DoubleBufferedPanel
+	Friend WithEvents FirstLineBox As DoubleBufferedPanel
+	Friend WithEvents SecondLineBox As DoubleBufferedPanel
+	Friend WithEvents ThirdLineBox As DoubleBufferedPanel
+	Friend WithEvents FourthLineBox As DoubleBufferedPanel
+	Friend WithEvents SubtitleLabel As DoubleBufferedLabel
+	Friend WithEvents FifthLineBox As DoubleBufferedPanel
+	Friend WithEvents SixthLineBox As DoubleBufferedPanel
+	Friend WithEvents SeventhLineBox As DoubleBufferedPanel
+	Friend WithEvents EighthLineBox As DoubleBufferedPanel
+	Friend WithEvents NinthLineBox As DoubleBufferedPanel
+	Friend WithEvents PrefixLabel As DoubleBufferedLabel
+	Friend WithEvents SuffixLabel As DoubleBufferedLabel
+	Friend WithEvents CaptionLabel As DoubleBufferedLabel
+	Friend WithEvents LegendLabel As DoubleBufferedLabel
+	Friend WithEvents ColumnOneBox As DoubleBufferedPanel
+	Friend WithEvents ColumnTwoBox As DoubleBufferedPanel
+	Friend WithEvents ColumnThreeBox As DoubleBufferedPanel
+	Friend WithEvents ColumnFourBox As DoubleBufferedPanel
+	Friend WithEvents ColumnFiveBox As DoubleBufferedPanel
+	Friend WithEvents ColumnSixBox As DoubleBufferedPanel
+	Friend WithEvents ColumnSevenBox As DoubleBufferedPanel
+	Friend WithEvents ColumnEightBox As DoubleBufferedPanel
+	Friend WithEvents SummaryLabel As DoubleBufferedLabel
+	Friend WithEvents DetailBox As DoubleBufferedPanel
+	Friend WithEvents RemarkBox As DoubleBufferedPanel
+	Friend WithEvents CommentBox As DoubleBufferedPanel
+	Friend WithEvents NoticeLabel As DoubleBufferedLabel
+	Friend WithEvents WarningLabel As DoubleBufferedLabel
+	Friend WithEvents ErrorBox As DoubleBufferedPanel
+	Friend WithEvents InfoLabel As DoubleBufferedLabel
+	Friend WithEvents HintLabel As DoubleBufferedLabel
+	Friend WithEvents ToolTipLabel As DoubleBufferedLabel
+	Friend WithEvents BannerLabel As DoubleBufferedLabel
+	Friend WithEvents TrailerLabel As DoubleBufferedLabel
+	Friend WithEvents StampLabel As DoubleBufferedLabel
+	Friend WithEvents SealLabel As DoubleBufferedLabel
+	Friend WithEvents BadgeLabel As DoubleBufferedLabel
+	Friend WithEvents ChipLabel As DoubleBufferedLabel
+	Friend WithEvents TokenLabel As DoubleBufferedLabel
+	Friend WithEvents MarkerLabel As DoubleBufferedLabel
+	Friend WithEvents FlagLabel As DoubleBufferedLabel
+End Class
+End Namespace
