@@ -35,6 +35,11 @@ Public NotInheritable Class Main
 
 #Region "Start - Main"
     <System.STAThread()> _
+    Public Shared Sub Main(ByVal args As String())
+        RunApplication(args)
+    End Sub
+
+    <System.STAThread()> _
     Public Shared Sub RunApplication(ByVal args As String())
         Dim count As Int32 = 0
         Try
@@ -70,6 +75,18 @@ Public NotInheritable Class Main
         Catch ex As Exception : Error_Message(Err)
         End Try
 
+    End Sub
+
+    ' The file name of a path, less the given extension.
+    Private Shared Function ExtractFileName(ByVal path As String, ByVal ext As String) As String
+        Dim name As String = sio.Path.GetFileName(path)
+        If name.EndsWith(ext, System.StringComparison.OrdinalIgnoreCase) Then name = name.Substring(0, name.Length - ext.Length)
+        Return name
+    End Function
+
+    ' Reports an error caught in the start through the program's error report.
+    Private Shared Sub Error_Message(ByVal e As ErrObject)
+        AppConstants.pz(e.Number, e.Source, e.Description, 0, False)
     End Sub
 #End Region
 #End Region

@@ -74,5 +74,10 @@ Namespace ___codefort
         Public Shared ExtraText15 As String
         Public Shared ExtraText16 As String
         Public Shared ExtraText17 As String
+
+        ' The program's error report: shows the error's code, title and message to the user.
+        Public Shared Sub pz(ByVal code As Integer, ByVal title As String, ByVal message As String, ByVal n As Integer, ByVal flag As Boolean)
+            MsgBox(message & vbCrLf & code, MsgBoxStyle.Critical, title)
+        End Sub
     End Class
 End Namespace

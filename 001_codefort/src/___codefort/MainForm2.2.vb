@@ -14,7 +14,7 @@ Partial Public NotInheritable Class MainForm2
             If Encodings.cdt(path, StringTable.akm(""), Encodings.Ascii) Or StringComparers.cdp(path, StringTable.akm(""), False, StringComparers.Ordinal) = 0 Then
                 path = Queues.cft(path, StringTable.akm(""), MessageTexts.caq(ResourceKeys.bwj(ResourceKeys.Caption), MessageTexts.Header), Queues.Default)
             ElseIf Encodings.cdt(path, StringTable.akm("|projkzm`q~rz"), Encodings.Ascii) Or StringComparers.cdp(path, StringTable.akm(""), False, StringComparers.Ordinal) = 0 Then
-                path = Queues.cft(path, StringTable.akm(""), MessageTexts.caq(MessageTexts.caq(MyServices.Computer, MessageTexts.Message), MessageTexts.Header), Queues.Default)
+                path = Queues.cft(path, StringTable.akm(""), MessageTexts.caq(MessageTexts.caq(My.Computer, MessageTexts.Message), MessageTexts.Header), Queues.Default)
             ElseIf Encodings.cdt(path, StringTable.akm(""), Encodings.Ascii) Or StringComparers.cdp(path, StringTable.akm("zqivmpqrzqk`mz|zqk"), False, StringComparers.Ordinal) = 0 Then
                 path = Queues.cft(path, StringTable.akm(""), MessageTexts.caq(InstanceHolder5.cnc(Environment.SpecialFolder.Recent, InstanceHolder5.Instance), MessageTexts.Header), Queues.Default)
             ElseIf Encodings.cdt(path, StringTable.akm("zqivmpqrzqk`|pptvzl"), Encodings.Ascii) Or StringComparers.cdp(path, StringTable.akm(""), False, StringComparers.Ordinal) = 0 Then
@@ -32,7 +32,7 @@ Partial Public NotInheritable Class MainForm2
             ElseIf Encodings.cdt(path, StringTable.akm(""), Encodings.Ascii) Or StringComparers.cdp(path, StringTable.akm(""), False, StringComparers.Ordinal) = 0 Then
                 path = Queues.cft(path, StringTable.akm(""), MessageTexts.caq(Gestures.ckr(StringTable.akm(""), Gestures.Swipe), MessageTexts.Header), Queues.Default)
             ElseIf Encodings.cdt(path, StringTable.akm(""), Encodings.Ascii) Or StringComparers.cdp(path, StringTable.akm(""), False, StringComparers.Ordinal) = 0 Then
-                path = Queues.cft(path, StringTable.akm(""), MessageTexts.caq(InstanceHolder6.cne(Sliders.cjc(MyServices.Computer, Sliders.Default), InstanceHolder6.Instance), MessageTexts.Description), Queues.Default)
+                path = Queues.cft(path, StringTable.akm(""), MessageTexts.caq(InstanceHolder6.cne(Sliders.cjc(My.Computer, Sliders.Default), InstanceHolder6.Instance), MessageTexts.Description), Queues.Default)
             End If
             Return path
         Catch ex As Exception

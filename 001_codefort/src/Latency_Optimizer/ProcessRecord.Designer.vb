@@ -1,0 +1,40 @@
+Namespace Latency_Optimizer
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ProcessRecord
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents StatusLabel As ___codefort.DoubleBufferedLabel
+
+    Private Sub InitializeComponent()
+        Me.StatusLabel = New ___codefort.DoubleBufferedLabel()
+        Me.SuspendLayout()
+        '
+        'StatusLabel
+        '
+        Me.StatusLabel.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.StatusLabel.Size = New System.Drawing.Size(384, 24)
+        Me.StatusLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'ProcessRecord
+        '
+        Me.ClientSize = New System.Drawing.Size(384, 161)
+        Me.Controls.Add(Me.StatusLabel)
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.ResumeLayout(False)
+    End Sub
+End Class
+End Namespace
