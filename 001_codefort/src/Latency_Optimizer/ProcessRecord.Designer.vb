@@ -18,9 +18,11 @@ Partial Class ProcessRecord
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents StatusLabel As ___codefort.DoubleBufferedLabel
+    Friend WithEvents ValuesButton As System.Windows.Forms.Button
 
     Private Sub InitializeComponent()
         Me.StatusLabel = New ___codefort.DoubleBufferedLabel()
+        Me.ValuesButton = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'StatusLabel
@@ -29,10 +31,17 @@ Partial Class ProcessRecord
         Me.StatusLabel.Size = New System.Drawing.Size(384, 24)
         Me.StatusLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
+        'ValuesButton
+        '
+        Me.ValuesButton.Location = New System.Drawing.Point(12, 12)
+        Me.ValuesButton.Size = New System.Drawing.Size(360, 28)
+        Me.ValuesButton.Text = "Choose a value..."
+        '
         'ProcessRecord
         '
         Me.ClientSize = New System.Drawing.Size(384, 161)
         Me.Controls.Add(Me.StatusLabel)
+        Me.Controls.Add(Me.ValuesButton)
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.ResumeLayout(False)
     End Sub

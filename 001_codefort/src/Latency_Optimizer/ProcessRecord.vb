@@ -15,5 +15,17 @@ Partial Public NotInheritable Class ProcessRecord
     Public Sub OnSplashClosed()
         Me.Show()
     End Sub
+
+    Private Sub ValuesButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ValuesButton.Click
+        Using list As New ___codefort.OptimizerForm
+            ' More values than the list's frame shows, so its scroll bar has work.
+            For i As Integer = 0 To 19
+                list.Panel2.Controls.Add(New Label With {.Text = "Value " & (i + 1), .Bounds = New Rectangle(0, i * 24, list.Panel2.Width, 24)})
+            Next
+            list.Panel2.Height = 20 * 24
+            list.ShowDialog(Me)
+            StatusLabel.Text = If(list.ValueLabel Is Nothing, "No value chosen", "Value: " & list.ValueLabel.Text)
+        End Using
+    End Sub
 End Class
 End Namespace

@@ -6,6 +6,14 @@ Partial Public NotInheritable Class OptimizerForm
 
     Public ValueLabel As System.Windows.Forms.Label
 
+    Private Sub OptimizerForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        For Each item As System.Windows.Forms.Label In Panel2.Controls.OfType(Of System.Windows.Forms.Label)()
+            AddHandler item.MouseEnter, AddressOf Label_MouseEnter
+            AddHandler item.MouseLeave, AddressOf Label_MouseLeave
+            AddHandler item.Click, AddressOf Label_Click
+        Next
+    End Sub
+
     Private Sub Label_MouseEnter(sender As System.Windows.Forms.Label, e As System.EventArgs)
         sender.BackColor = Color.FromArgb(255, 76, 76, 76)
     End Sub
