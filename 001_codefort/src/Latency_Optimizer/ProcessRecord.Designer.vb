@@ -19,10 +19,12 @@ Partial Class ProcessRecord
 
     Friend WithEvents StatusLabel As ___codefort.DoubleBufferedLabel
     Friend WithEvents ValuesButton As System.Windows.Forms.Button
+    Friend WithEvents PopupButton As System.Windows.Forms.Button
 
     Private Sub InitializeComponent()
         Me.StatusLabel = New ___codefort.DoubleBufferedLabel()
         Me.ValuesButton = New System.Windows.Forms.Button()
+        Me.PopupButton = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'StatusLabel
@@ -37,11 +39,18 @@ Partial Class ProcessRecord
         Me.ValuesButton.Size = New System.Drawing.Size(360, 28)
         Me.ValuesButton.Text = "Choose a value..."
         '
+        'PopupButton
+        '
+        Me.PopupButton.Location = New System.Drawing.Point(12, 46)
+        Me.PopupButton.Size = New System.Drawing.Size(360, 28)
+        Me.PopupButton.Text = "Show the pop-up"
+        '
         'ProcessRecord
         '
         Me.ClientSize = New System.Drawing.Size(384, 161)
         Me.Controls.Add(Me.StatusLabel)
         Me.Controls.Add(Me.ValuesButton)
+        Me.Controls.Add(Me.PopupButton)
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.ResumeLayout(False)
     End Sub

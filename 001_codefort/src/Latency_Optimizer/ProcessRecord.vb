@@ -27,5 +27,12 @@ Partial Public NotInheritable Class ProcessRecord
             StatusLabel.Text = If(list.ValueLabel Is Nothing, "No value chosen", "Value: " & list.ValueLabel.Text)
         End Using
     End Sub
+
+    Private Sub PopupButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PopupButton.Click
+        Dim popup As New ___codefort.MainForm4
+        popup.TitleLabel.Text = "Notice"
+        popup.MainLabel.Text = "Nothing needs your attention."
+        popup.Show()
+    End Sub
 End Class
 End Namespace

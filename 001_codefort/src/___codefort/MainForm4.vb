@@ -38,11 +38,13 @@ Partial Public NotInheritable Class MainForm4
         Me.Controls.Add(DbLabel2)
     End Sub
 
-    Private Sub ExitButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ExitButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles ExitButton.Click
         Me.Close()
     End Sub
 
-    Private Sub ExitButton_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ExitButton_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles ExitButton.MouseEnter
         Dim cover As Bitmap = CType(bg_img_cover.Clone(), Bitmap)
         Dim g As Graphics = Graphics.FromImage(cover)
         g.DrawImage(My.Resources.closecmdover, ExitButton.Left, ExitButton.Top, 24, 24)
@@ -50,12 +52,14 @@ Partial Public NotInheritable Class MainForm4
         startact = False
     End Sub
 
-    Private Sub ExitButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ExitButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles ExitButton.MouseLeave
         wui.ua_draw(bg_img_cover, 255, Me)
         startact = True
     End Sub
 
-    Private Sub MainForm4_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MainForm4_Load(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles MyBase.Load
         Me.Hide()
         Try
             Me.SetStyle(ControlStyles.OptimizedDoubleBuffer, True)
@@ -66,11 +70,16 @@ Partial Public NotInheritable Class MainForm4
             Me.UpdateStyles()
         Catch ex As Exception
         End Try
+        ' BuildLayout draws the controls onto a copy of a blank background the form's size.
+        wui = New LayeredWindowHelper
+        bg_img = New Bitmap(Me.Width, Me.Height)
+        bg_img_cover = New Bitmap(bg_img)
         Me.BuildLayout()
         Me.Show()
     End Sub
 
-    Private Sub TitleLabel_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TitleLabel_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
+        Handles TitleLabel.MouseUp
         If e.Button = System.Windows.Forms.MouseButtons.Left Then
             buprubbed = False
         End If
