@@ -56,6 +56,16 @@ Friend Module Ui
         Return said
     End Function
 
+    ' Lets the forms handle their messages until done holds, for at most five seconds.
+    Function PumpUntil(ByVal done As Func(Of Boolean)) As Boolean
+        Dim stopAt As Date = Date.Now.AddSeconds(5)
+        Do Until done() OrElse Date.Now > stopAt
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        Return done()
+    End Function
+
     ' Raises a control's event as the user's mouse would, through its On... method.
     Sub Raise(ByVal c As Control, ByVal onEvent As String)
         GetType(Control).GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})

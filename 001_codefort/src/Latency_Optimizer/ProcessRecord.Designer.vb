@@ -20,11 +20,13 @@ Partial Class ProcessRecord
     Friend WithEvents StatusLabel As ___codefort.DoubleBufferedLabel
     Friend WithEvents ValuesButton As System.Windows.Forms.Button
     Friend WithEvents PopupButton As System.Windows.Forms.Button
+    Friend WithEvents MessageButton As System.Windows.Forms.Button
 
     Private Sub InitializeComponent()
         Me.StatusLabel = New ___codefort.DoubleBufferedLabel()
         Me.ValuesButton = New System.Windows.Forms.Button()
         Me.PopupButton = New System.Windows.Forms.Button()
+        Me.MessageButton = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'StatusLabel
@@ -45,12 +47,19 @@ Partial Class ProcessRecord
         Me.PopupButton.Size = New System.Drawing.Size(360, 28)
         Me.PopupButton.Text = "Show the pop-up"
         '
+        'MessageButton
+        '
+        Me.MessageButton.Location = New System.Drawing.Point(12, 80)
+        Me.MessageButton.Size = New System.Drawing.Size(360, 28)
+        Me.MessageButton.Text = "Write a message..."
+        '
         'ProcessRecord
         '
         Me.ClientSize = New System.Drawing.Size(384, 161)
         Me.Controls.Add(Me.StatusLabel)
         Me.Controls.Add(Me.ValuesButton)
         Me.Controls.Add(Me.PopupButton)
+        Me.Controls.Add(Me.MessageButton)
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.ResumeLayout(False)
     End Sub

@@ -34,5 +34,12 @@ Partial Public NotInheritable Class ProcessRecord
         popup.MainLabel.Text = "Nothing needs your attention."
         popup.Show()
     End Sub
+
+    Private Sub MessageButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MessageButton.Click
+        ' Shown modeless: a modal back window would shut its message window out of the input.
+        Dim back As New ___codefort.MainForm3
+        AddHandler back.FormClosed, Sub() StatusLabel.Text = "Result " & back.ResultCode & ": " & back.NotesText
+        back.Show()
+    End Sub
 End Class
 End Namespace

@@ -69,7 +69,19 @@ Partial Public NotInheritable Class MainForm3
     End Sub
 #End Region
 #Region "Form Events"
-    Private Sub Form_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' PrepareSnapshot draws the controls onto a copy of a blank back the form's size.
+        l_generalback = New LayeredWindowHelper
+        l_generalbackbmp = New Drawing.Bitmap(Me.Width, Me.Height)
+        l_blurbackbmp = New Drawing.Bitmap(l_generalbackbmp)
+        g_msgbox = New Latency_Optimizer.msgwinback
+    End Sub
+    Private Sub Form_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+        PrepareSnapshot()
+        g_msgbox.Show(Me)
+    End Sub
+    Private Sub Form_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) _
+        Handles MyBase.FormClosing
         NotesText = g_msgbox.bsg.rtb_bits.Text.Trim()
         If IsDirty Then
             LogText = g_msgbox.brI.Text.Trim()
@@ -79,7 +91,8 @@ Partial Public NotInheritable Class MainForm3
         ResultCode = g_msgbox.bmB
         g_msgbox.Close()
     End Sub
-    Private Sub Form_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Form_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
+        Handles MyBase.MouseUp
         Select Case e.Button
             Case System.Windows.Forms.MouseButtons.Left
                 l_mdown = False
