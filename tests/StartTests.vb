@@ -29,4 +29,11 @@ Public Class StartTests
         Assert.True(AppConstants.UseCache)
         Assert.False(AppConstants.IsSilent)
     End Sub
+
+    <Fact>
+    Public Sub AFailingStartIsReportedToTheUser()
+        Dim said As String = AnswerMessageBox("OK", Sub() Main.RunApplication(Nothing))
+        ' 91 is the error number Visual Basic gives a NullReferenceException.
+        Assert.EndsWith(vbCrLf & "91", said)
+    End Sub
 End Class
