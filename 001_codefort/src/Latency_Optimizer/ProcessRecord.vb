@@ -22,7 +22,7 @@ Partial Public NotInheritable Class ProcessRecord
             For i As Integer = 0 To 19
                 list.Panel2.Controls.Add(New Label With {.Text = "Value " & (i + 1), .Bounds = New Rectangle(0, i * 24, list.Panel2.Width, 24)})
             Next
-            list.Panel2.Height = 20 * 24
+            list.Panel2.Height = list.Panel2.Controls.Count * 24
             list.ShowDialog(Me)
             StatusLabel.Text = If(list.ValueLabel Is Nothing, "No value chosen", "Value: " & list.ValueLabel.Text)
         End Using
