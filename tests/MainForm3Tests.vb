@@ -2,11 +2,16 @@ Imports Latency_Optimizer
 Imports ___codefort
 
 Public Class MainForm3Tests
+    ' The message window, once a back window being shown has opened it.
+    Private Shared Function OpenedMessage() As msgwinback
+        Assert.True(PumpUntil(Function() Application.OpenForms.OfType(Of msgwinback).Any()))
+        Return Application.OpenForms.OfType(Of msgwinback).Single()
+    End Function
+
     ' Shows a back window and returns the message window it opens on top of itself.
     Private Shared Function ShowBack(ByVal back As MainForm3) As msgwinback
         back.Show()
-        Assert.True(PumpUntil(Function() Application.OpenForms.OfType(Of msgwinback).Any()))
-        Dim box As msgwinback = Application.OpenForms.OfType(Of msgwinback).Single()
+        Dim box As msgwinback = OpenedMessage()
         Assert.Same(back, box.Owner)
         Return box
     End Function
@@ -15,8 +20,7 @@ Public Class MainForm3Tests
     Public Sub MainWindowShowsTheResultAndNotesOfTheMessage()
         Using main As New ProcessRecord
             Raise(main.MessageButton, "OnClick")
-            Assert.True(PumpUntil(Function() Application.OpenForms.OfType(Of msgwinback).Any()))
-            Dim box As msgwinback = Application.OpenForms.OfType(Of msgwinback).Single()
+            Dim box As msgwinback = OpenedMessage()
             box.bsg.rtb_bits.Text = " call back "
             Raise(box.OkButton, "OnClick")
             Assert.Equal("Result 1: call back", main.StatusLabel.Text)
