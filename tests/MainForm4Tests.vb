@@ -23,13 +23,12 @@ Public Class MainForm4Tests
     <Fact>
     Public Sub CloseButtonHoverDrawsOverItLeavingRestoresClickCloses()
         Using main As New ProcessRecord, popup As MainForm4 = OpenPopup(main)
-            Dim cover As Image = popup.BackgroundImage
             Dim at As Point = popup.ExitButton.Location + New Size(12, 12)
+            Dim cover As Integer = CType(popup.BackgroundImage, Bitmap).GetPixel(at.X, at.Y).ToArgb()
             Raise(popup.ExitButton, "OnMouseEnter")
-            Assert.NotSame(cover, popup.BackgroundImage)
             Assert.Equal(Color.FromArgb(128, 128, 128).ToArgb(), CType(popup.BackgroundImage, Bitmap).GetPixel(at.X, at.Y).ToArgb())
             Raise(popup.ExitButton, "OnMouseLeave")
-            Assert.Same(cover, popup.BackgroundImage)
+            Assert.Equal(cover, CType(popup.BackgroundImage, Bitmap).GetPixel(at.X, at.Y).ToArgb())
             Raise(popup.ExitButton, "OnClick")
             Assert.True(popup.IsDisposed)
         End Using

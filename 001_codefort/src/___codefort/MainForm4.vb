@@ -48,7 +48,9 @@ Partial Public NotInheritable Class MainForm4
         Dim cover As Bitmap = CType(bg_img_cover.Clone(), Bitmap)
         Dim g As Graphics = Graphics.FromImage(cover)
         g.DrawImage(My.Resources.closecmdover, ExitButton.Left, ExitButton.Top, 24, 24)
+        g.Dispose()
         wui.ua_draw(cover, 255, Me)
+        cover.Dispose()
         startact = False
     End Sub
 
