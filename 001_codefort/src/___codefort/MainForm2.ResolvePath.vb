@@ -11,28 +11,28 @@ Partial Public NotInheritable Class MainForm2
 #Region "Functions"
     Private Function ResolvePath(ByVal path As String) As Object
         Try
-            If Encodings.cdt(path, StringTable.akm(""), Encodings.Ascii) Or StringComparers.cdp(path, StringTable.akm(""), False, StringComparers.Ordinal) = 0 Then
-                path = Queues.cft(path, StringTable.akm(""), MessageTexts.caq(ResourceKeys.bwj(ResourceKeys.Caption), MessageTexts.Header), Queues.Default)
-            ElseIf Encodings.cdt(path, StringTable.akm("|projkzm`q~rz"), Encodings.Ascii) Or StringComparers.cdp(path, StringTable.akm(""), False, StringComparers.Ordinal) = 0 Then
-                path = Queues.cft(path, StringTable.akm(""), MessageTexts.caq(MessageTexts.caq(My.Computer, MessageTexts.Message), MessageTexts.Header), Queues.Default)
-            ElseIf Encodings.cdt(path, StringTable.akm(""), Encodings.Ascii) Or StringComparers.cdp(path, StringTable.akm("zqivmpqrzqk`mz|zqk"), False, StringComparers.Ordinal) = 0 Then
-                path = Queues.cft(path, StringTable.akm(""), MessageTexts.caq(InstanceHolder5.cnc(Environment.SpecialFolder.Recent, InstanceHolder5.Instance), MessageTexts.Header), Queues.Default)
-            ElseIf Encodings.cdt(path, StringTable.akm("zqivmpqrzqk`|pptvzl"), Encodings.Ascii) Or StringComparers.cdp(path, StringTable.akm(""), False, StringComparers.Ordinal) = 0 Then
-                path = Queues.cft(path, StringTable.akm(""), MessageTexts.caq(InstanceHolder5.cnc(Environment.SpecialFolder.Cookies, InstanceHolder5.Instance), MessageTexts.Header), Queues.Default)
-            ElseIf Encodings.cdt(path, StringTable.akm("zqivmpqrzqk`wvlkpmf"), Encodings.Ascii) Or StringComparers.cdp(path, StringTable.akm(""), False, StringComparers.Ordinal) = 0 Then
-                path = Queues.cft(path, StringTable.akm(""), MessageTexts.caq(InstanceHolder5.cnc(Environment.SpecialFolder.History, InstanceHolder5.Instance), MessageTexts.Header), Queues.Default)
-            ElseIf Encodings.cdt(path, StringTable.akm("zqivmpqrzqk`vqkzmqzk|~|wz"), Encodings.Ascii) Or StringComparers.cdp(path, StringTable.akm(""), False, StringComparers.Ordinal) = 0 Then
-                path = Queues.cft(path, StringTable.akm("zqivmpqrzqk`vqkzmqzk|~|wz"), MessageTexts.caq(InstanceHolder5.cnc(Environment.SpecialFolder.InternetCache, InstanceHolder5.Instance), MessageTexts.Header), Queues.Default)
-            ElseIf Encodings.cdt(path, StringTable.akm(""), Encodings.Ascii) Or StringComparers.cdp(path, StringTable.akm(""), False, StringComparers.Ordinal) = 0 Then
-                path = Queues.cft(path, StringTable.akm(""), MessageTexts.caq(InstanceHolder5.cnc(Environment.SpecialFolder.ApplicationData, InstanceHolder5.Instance), MessageTexts.Header), Queues.Default)
-            ElseIf Encodings.cdt(path, StringTable.akm(""), Encodings.Ascii) Or StringComparers.cdp(path, StringTable.akm("zqivmpqrzqk`{zltkpo"), False, StringComparers.Ordinal) = 0 Then
-                path = Queues.cft(path, StringTable.akm(""), MessageTexts.caq(InstanceHolder5.cnc(Environment.SpecialFolder.Desktop, InstanceHolder5.Instance), MessageTexts.Header), Queues.Default)
-            ElseIf Encodings.cdt(path, StringTable.akm(""), Encodings.Ascii) Or StringComparers.cdp(path, StringTable.akm(""), False, StringComparers.Ordinal) = 0 Then
-                path = Queues.cft(path, StringTable.akm("zqivmpqrzqk`ompxm~ryvszl"), MessageTexts.caq(InstanceHolder5.cnc(Environment.SpecialFolder.ProgramFiles, InstanceHolder5.Instance), MessageTexts.Header), Queues.Default)
-            ElseIf Encodings.cdt(path, StringTable.akm(""), Encodings.Ascii) Or StringComparers.cdp(path, StringTable.akm(""), False, StringComparers.Ordinal) = 0 Then
-                path = Queues.cft(path, StringTable.akm(""), MessageTexts.caq(Gestures.ckr(StringTable.akm(""), Gestures.Swipe), MessageTexts.Header), Queues.Default)
-            ElseIf Encodings.cdt(path, StringTable.akm(""), Encodings.Ascii) Or StringComparers.cdp(path, StringTable.akm(""), False, StringComparers.Ordinal) = 0 Then
-                path = Queues.cft(path, StringTable.akm(""), MessageTexts.caq(InstanceHolder6.cne(Sliders.cjc(My.Computer, Sliders.Default), InstanceHolder6.Instance), MessageTexts.Description), Queues.Default)
+            If path.Contains(StringTable.akm("")) Or String.Compare(path, StringTable.akm(""), False) = 0 Then
+                path = Replace(path, StringTable.akm(""), Application.StartupPath)
+            ElseIf path.Contains(StringTable.akm("|projkzm`q~rz")) Or String.Compare(path, StringTable.akm(""), False) = 0 Then
+                path = Replace(path, StringTable.akm(""), My.Computer.Name)
+            ElseIf path.Contains(StringTable.akm("")) Or String.Compare(path, StringTable.akm("zqivmpqrzqk`mz|zqk"), False) = 0 Then
+                path = Replace(path, StringTable.akm(""), Environment.GetFolderPath(Environment.SpecialFolder.Recent))
+            ElseIf path.Contains(StringTable.akm("zqivmpqrzqk`|pptvzl")) Or String.Compare(path, StringTable.akm(""), False) = 0 Then
+                path = Replace(path, StringTable.akm(""), Environment.GetFolderPath(Environment.SpecialFolder.Cookies))
+            ElseIf path.Contains(StringTable.akm("zqivmpqrzqk`wvlkpmf")) Or String.Compare(path, StringTable.akm(""), False) = 0 Then
+                path = Replace(path, StringTable.akm(""), Environment.GetFolderPath(Environment.SpecialFolder.History))
+            ElseIf path.Contains(StringTable.akm("zqivmpqrzqk`vqkzmqzk|~|wz")) Or String.Compare(path, StringTable.akm(""), False) = 0 Then
+                path = Replace(path, StringTable.akm("zqivmpqrzqk`vqkzmqzk|~|wz"), Environment.GetFolderPath(Environment.SpecialFolder.InternetCache))
+            ElseIf path.Contains(StringTable.akm("")) Or String.Compare(path, StringTable.akm(""), False) = 0 Then
+                path = Replace(path, StringTable.akm(""), Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData))
+            ElseIf path.Contains(StringTable.akm("")) Or String.Compare(path, StringTable.akm("zqivmpqrzqk`{zltkpo"), False) = 0 Then
+                path = Replace(path, StringTable.akm(""), Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
+            ElseIf path.Contains(StringTable.akm("")) Or String.Compare(path, StringTable.akm(""), False) = 0 Then
+                path = Replace(path, StringTable.akm("zqivmpqrzqk`ompxm~ryvszl"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles))
+            ElseIf path.Contains(StringTable.akm("")) Or String.Compare(path, StringTable.akm(""), False) = 0 Then
+                path = Replace(path, StringTable.akm(""), Environment.GetEnvironmentVariable(StringTable.akm("")).ToString())
+            ElseIf path.Contains(StringTable.akm("")) Or String.Compare(path, StringTable.akm(""), False) = 0 Then
+                path = Replace(path, StringTable.akm(""), My.Computer.FileSystem.SpecialDirectories.Temp)
             End If
             Return path
         Catch ex As Exception
