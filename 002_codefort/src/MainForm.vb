@@ -22,7 +22,7 @@ Public NotInheritable Class MainForm
 
         Dim by As System.Windows.Forms.DialogResult
 
-        by = MessageBox.Show(StringTable.ala("~MZ" & ChrW(31) & "FPJ" & ChrW(31) & "LWJMZ" & ChrW(31) & "FPJ" & ChrW(31) & "H^QK" & ChrW(31) & "KP" & ChrW(31) & "\^Q\ZS" & ChrW(31) & "[PHQSP^[" & ChrW(31) & "PY" & ChrW(31) & "QZH" & ChrW(31) & "s^KZQ\F" & ChrW(31) & "pOKVRVEZM" & ChrW(31) & "IZMLVPQ" & ChrW(0)), StringTable.ala("|^Q\ZS"), _
+        by = MessageBox.Show(StringTable.Decode("~MZ" & ChrW(31) & "FPJ" & ChrW(31) & "LWJMZ" & ChrW(31) & "FPJ" & ChrW(31) & "H^QK" & ChrW(31) & "KP" & ChrW(31) & "\^Q\ZS" & ChrW(31) & "[PHQSP^[" & ChrW(31) & "PY" & ChrW(31) & "QZH" & ChrW(31) & "s^KZQ\F" & ChrW(31) & "pOKVRVEZM" & ChrW(31) & "IZMLVPQ" & ChrW(0)), StringTable.Decode("|^Q\ZS"), _
  MessageBoxButtons.YesNo, _
  MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
 

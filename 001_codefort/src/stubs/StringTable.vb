@@ -5,13 +5,5 @@ Namespace ___codefort
         Public Shared Function Decode(ByVal text As String) As String
             Return text
         End Function
-
-        Public Shared Function akm(ByVal text As String) As String
-            Return Decode(text)
-        End Function
-
-        Public Shared Function ala(ByVal text As String) As String
-            Return Decode(text)
-        End Function
     End Class
 End Namespace
