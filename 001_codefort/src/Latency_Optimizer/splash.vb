@@ -36,7 +36,7 @@ Partial Public NotInheritable Class splash
             Me.UpdateStyles()
         Catch ex As Exception
         End Try
-        Dim v() As String = G.info.Version.Split(".")
+        Dim v() As String = My.Application.Info.Version.ToString().Split(".")
         HeadingLabel.Text = v(0) & StringTable.Decode(ChrW(17)) & v(1)
         VersionLabel.Text = v(2) & v(3)
         Renderer._REDRAW()
