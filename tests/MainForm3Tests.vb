@@ -21,7 +21,7 @@ Public Class MainForm3Tests
         Using main As New ProcessRecord
             Raise(main.MessageButton, "OnClick")
             Dim box As msgwinback = OpenedMessage()
-            box.bsg.rtb_bits.Text = " call back "
+            box.NotesPanel.rtb_bits.Text = " call back "
             Raise(box.OkButton, "OnClick")
             Assert.Equal("Result 1: call back", main.StatusLabel.Text)
             Assert.False(Application.OpenForms.OfType(Of MainForm3).Any())
@@ -33,10 +33,10 @@ Public Class MainForm3Tests
         For Each dirty As Boolean In {False, True}
             Using back As New MainForm3 With {.IsDirty = dirty}
                 Dim box As msgwinback = ShowBack(back)
-                box.bsg.rtb_bits.Text = " notes "
-                box.bpU.rtb_bits.Text = " kept log "
-                box.brI.Text = " typed log "
-                box.bmB = 7
+                box.NotesPanel.rtb_bits.Text = " notes "
+                box.LogPanel.rtb_bits.Text = " kept log "
+                box.LogBox.Text = " typed log "
+                box.ResultCode = 7
                 back.Close()
                 Assert.Equal("notes", back.NotesText)
                 Assert.Equal(If(dirty, "typed log", "kept log"), back.LogText)

@@ -17,34 +17,34 @@ Partial Class msgwinback
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents bsg As RichTextPanel
-    Friend WithEvents bpU As RichTextPanel
-    Friend WithEvents brI As System.Windows.Forms.TextBox
+    Friend WithEvents NotesPanel As RichTextPanel
+    Friend WithEvents LogPanel As RichTextPanel
+    Friend WithEvents LogBox As System.Windows.Forms.TextBox
     Friend WithEvents OkButton As System.Windows.Forms.Button
     Friend WithEvents CloseButton As System.Windows.Forms.Button
 
     Private Sub InitializeComponent()
-        Me.bsg = New RichTextPanel()
-        Me.bpU = New RichTextPanel()
-        Me.brI = New System.Windows.Forms.TextBox()
+        Me.NotesPanel = New RichTextPanel()
+        Me.LogPanel = New RichTextPanel()
+        Me.LogBox = New System.Windows.Forms.TextBox()
         Me.OkButton = New System.Windows.Forms.Button()
         Me.CloseButton = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
-        'bsg
+        'NotesPanel
         '
-        Me.bsg.Location = New System.Drawing.Point(12, 12)
-        Me.bsg.Size = New System.Drawing.Size(336, 80)
+        Me.NotesPanel.Location = New System.Drawing.Point(12, 12)
+        Me.NotesPanel.Size = New System.Drawing.Size(336, 80)
         '
-        'bpU
+        'LogPanel
         '
-        Me.bpU.Location = New System.Drawing.Point(12, 100)
-        Me.bpU.Size = New System.Drawing.Size(336, 60)
+        Me.LogPanel.Location = New System.Drawing.Point(12, 100)
+        Me.LogPanel.Size = New System.Drawing.Size(336, 60)
         '
-        'brI
+        'LogBox
         '
-        Me.brI.Location = New System.Drawing.Point(12, 168)
-        Me.brI.Size = New System.Drawing.Size(336, 20)
+        Me.LogBox.Location = New System.Drawing.Point(12, 168)
+        Me.LogBox.Size = New System.Drawing.Size(336, 20)
         '
         'OkButton
         '
@@ -63,9 +63,9 @@ Partial Class msgwinback
         'msgwinback
         '
         Me.ClientSize = New System.Drawing.Size(360, 238)
-        Me.Controls.Add(Me.bsg)
-        Me.Controls.Add(Me.bpU)
-        Me.Controls.Add(Me.brI)
+        Me.Controls.Add(Me.NotesPanel)
+        Me.Controls.Add(Me.LogPanel)
+        Me.Controls.Add(Me.LogBox)
         Me.Controls.Add(Me.OkButton)
         Me.Controls.Add(Me.CloseButton)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None

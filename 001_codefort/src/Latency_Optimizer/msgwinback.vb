@@ -2,10 +2,10 @@ Namespace Latency_Optimizer
 Partial Public NotInheritable Class msgwinback
 
     ' The result the user chose: the DialogResult of the button that closed the message.
-    Public bmB As Integer
+    Public ResultCode As Integer
 
     Private Sub Answer_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OkButton.Click, CloseButton.Click
-        bmB = sender.DialogResult
+        ResultCode = sender.DialogResult
         ' The back window reads the texts while it closes, then closes this window.
         Me.Owner.Close()
     End Sub

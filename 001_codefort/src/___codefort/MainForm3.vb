@@ -82,13 +82,13 @@ Partial Public NotInheritable Class MainForm3
     End Sub
     Private Sub Form_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) _
         Handles MyBase.FormClosing
-        NotesText = g_msgbox.bsg.rtb_bits.Text.Trim()
+        NotesText = g_msgbox.NotesPanel.rtb_bits.Text.Trim()
         If IsDirty Then
-            LogText = g_msgbox.brI.Text.Trim()
+            LogText = g_msgbox.LogBox.Text.Trim()
         Else
-            LogText = g_msgbox.bpU.rtb_bits.Text.Trim()
+            LogText = g_msgbox.LogPanel.rtb_bits.Text.Trim()
         End If
-        ResultCode = g_msgbox.bmB
+        ResultCode = g_msgbox.ResultCode
         g_msgbox.Close()
     End Sub
     Private Sub Form_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
