@@ -14,7 +14,7 @@ Public Class MainForm4Tests
             Assert.True(popup.Visible)
             Assert.Equal("Notice", popup.TitleLabel.Text)
             Dim back As Bitmap = popup.BackgroundImage
-            ' The controls are drawn onto the blank background that ua_draw shows.
+            ' The controls are drawn onto the blank background that Draw shows.
             Assert.Equal(popup.MainLabel.BackColor.ToArgb(), back.GetPixel(popup.MainLabel.Left + 1, popup.MainLabel.Top + 1).ToArgb())
             Assert.Equal(0, back.GetPixel(2, popup.Height - 2).A)
         End Using

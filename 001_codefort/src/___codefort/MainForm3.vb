@@ -56,7 +56,7 @@ Partial Public NotInheritable Class MainForm3
                 End If
             Next
             Me.Region = New Drawing.Region()
-            l_generalback.ua_draw(l_blurbackbmp, 255, Me)
+            l_generalback.Draw(l_blurbackbmp, 255, Me)
             ResumeLayout()
             Application.DoEvents()
             Exit Sub

@@ -3,18 +3,18 @@ Imports System.Security.Permissions
 Namespace ___codefort
 Partial Public NotInheritable Class MainForm4
 
-    Dim wui As LayeredWindowHelper
+    Dim layeredWindow As LayeredWindowHelper
     Private bg_img, bg_img_cover As Bitmap
-    Private buprubbed As Boolean
+    Private isMouseDown As Boolean
     Private clickPoint As Point
     Private startact As Boolean
     Protected Overrides ReadOnly Property CreateParams() As System.Windows.Forms.CreateParams
         Get
             Dim perm As New SecurityPermission(PermissionState.Unrestricted)
             perm.Demand()
-            Const WS_EX_NOACTIVATE As Integer = 524288
+            Const WS_EX_LAYERED As Integer = 524288
             Dim cp As CreateParams = MyBase.CreateParams
-            cp.ExStyle = cp.ExStyle Or WS_EX_NOACTIVATE
+            cp.ExStyle = cp.ExStyle Or WS_EX_LAYERED
             Return cp
         End Get
     End Property
@@ -29,7 +29,7 @@ Partial Public NotInheritable Class MainForm4
             ctl.DrawToBitmap(bg_img_cover, ctl.Bounds)
         Next
         Me.Region = New Region()
-        wui.ua_draw(bg_img_cover, 255, Me)
+        layeredWindow.Draw(bg_img_cover, 255, Me)
         Me.ResumeLayout()
         Application.DoEvents()
         Me.Controls.Add(MainLabel)
@@ -49,14 +49,14 @@ Partial Public NotInheritable Class MainForm4
         Dim g As Graphics = Graphics.FromImage(cover)
         g.DrawImage(My.Resources.closecmdover, ExitButton.Left, ExitButton.Top, 24, 24)
         g.Dispose()
-        wui.ua_draw(cover, 255, Me)
+        layeredWindow.Draw(cover, 255, Me)
         cover.Dispose()
         startact = False
     End Sub
 
     Private Sub ExitButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) _
         Handles ExitButton.MouseLeave
-        wui.ua_draw(bg_img_cover, 255, Me)
+        layeredWindow.Draw(bg_img_cover, 255, Me)
         startact = True
     End Sub
 
@@ -73,7 +73,7 @@ Partial Public NotInheritable Class MainForm4
         Catch ex As Exception
         End Try
         ' BuildLayout draws the controls onto a copy of a blank background the form's size.
-        wui = New LayeredWindowHelper
+        layeredWindow = New LayeredWindowHelper
         bg_img = New Bitmap(Me.Width, Me.Height)
         bg_img_cover = New Bitmap(bg_img)
         Me.BuildLayout()
@@ -83,7 +83,7 @@ Partial Public NotInheritable Class MainForm4
     Private Sub TitleLabel_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
         Handles TitleLabel.MouseUp
         If e.Button = System.Windows.Forms.MouseButtons.Left Then
-            buprubbed = False
+            isMouseDown = False
         End If
     End Sub
 

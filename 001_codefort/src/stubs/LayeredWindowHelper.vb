@@ -5,7 +5,7 @@ Namespace ___codefort
     Public NotInheritable Class LayeredWindowHelper
         Private shown As Bitmap
 
-        Public Sub ua_draw(ByVal bitmap As Bitmap, ByVal alpha As Integer, ByVal form As Form)
+        Public Sub Draw(ByVal bitmap As Bitmap, ByVal alpha As Integer, ByVal form As Form)
             Dim before As Bitmap = shown
             shown = New Bitmap(bitmap)
             form.BackgroundImage = shown
