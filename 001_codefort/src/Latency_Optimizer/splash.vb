@@ -39,7 +39,7 @@ Partial Public NotInheritable Class splash
         Dim v() As String = My.Application.Info.Version.ToString().Split(".")
         HeadingLabel.Text = v(0) & StringTable.Decode(ChrW(17)) & v(1)
         VersionLabel.Text = v(2) & v(3)
-        Renderer._REDRAW()
+        Renderer.Redraw()
         Me.Show()
     End Sub
 End Class

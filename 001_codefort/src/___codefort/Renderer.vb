@@ -8,7 +8,7 @@ Public NotInheritable Class Renderer
     End Sub
 
     ' Repaints the surface and the labels on it at once.
-    Public Sub _REDRAW()
+    Public Sub Redraw()
         Me.Refresh()
     End Sub
 End Class
