@@ -86,7 +86,7 @@ Public NotInheritable Class Main
 
     ' Reports an error caught in the start through the program's error report.
     Private Shared Sub Error_Message(ByVal e As ErrObject)
-        AppConstants.pz(e.Number, e.Source, e.Description, 0, False)
+        AppConstants.ShowError(e.Number, e.Source, e.Description, 0, False)
     End Sub
 #End Region
 #End Region

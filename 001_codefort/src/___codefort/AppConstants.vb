@@ -76,7 +76,7 @@ Namespace ___codefort
         Public Shared ExtraText17 As String
 
         ' The program's error report: shows the error's code, title and message to the user.
-        Public Shared Sub pz(ByVal code As Integer, ByVal title As String, ByVal message As String, ByVal n As Integer, ByVal flag As Boolean)
+        Public Shared Sub ShowError(ByVal code As Integer, ByVal title As String, ByVal message As String, ByVal n As Integer, ByVal flag As Boolean)
             MsgBox(message & vbCrLf & code, MsgBoxStyle.Critical, title)
         End Sub
     End Class

@@ -36,7 +36,7 @@ Partial Public NotInheritable Class MainForm2
             End If
             Return path
         Catch ex As Exception
-            AppConstants.pz(10081, StringTable.Decode(""), StringTable.Decode("o^MLVQX" & ChrW(31) & "~ov" & ChrW(31) & "I^SJZL"), 6, False)
+            AppConstants.ShowError(10081, StringTable.Decode(""), StringTable.Decode("o^MLVQX" & ChrW(31) & "~ov" & ChrW(31) & "I^SJZL"), 6, False)
             Return path
         End Try
     End Function

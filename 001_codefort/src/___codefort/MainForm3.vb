@@ -61,10 +61,7 @@ Partial Public NotInheritable Class MainForm3
             Application.DoEvents()
             Exit Sub
         Catch ex As Exception
-            Dim errTitle As String = StringTable.Decode("")
-            Dim errMessage As String = StringTable.Decode("{M^HVQX" & ChrW(31) & "Y^VSJMZ")
-            Dim errCode As Integer = 10046
-            AppConstants.pz(errCode, errTitle, errMessage, 0, False)
+            AppConstants.ShowError(10046, StringTable.Decode(""), StringTable.Decode("{M^HVQX" & ChrW(31) & "Y^VSJMZ"), 0, False)
         End Try
     End Sub
 #End Region
