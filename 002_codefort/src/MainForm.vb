@@ -11,7 +11,7 @@ Public NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub FLOATING_WINDOW_FormClosing(ByVal sender As Object, _
+    Private Sub MainForm_FormClosing(ByVal sender As Object, _
  ByVal e As System.Windows.Forms.FormClosingEventArgs) _
  Handles MyBase.FormClosing
 
@@ -20,13 +20,13 @@ Public NotInheritable Class MainForm
         ' Cancel first; any answer but Yes leaves the form open.
         e.Cancel = True
 
-        Dim by As System.Windows.Forms.DialogResult
+        Dim answer As System.Windows.Forms.DialogResult
 
-        by = MessageBox.Show(StringTable.Decode("~MZ" & ChrW(31) & "FPJ" & ChrW(31) & "LWJMZ" & ChrW(31) & "FPJ" & ChrW(31) & "H^QK" & ChrW(31) & "KP" & ChrW(31) & "\^Q\ZS" & ChrW(31) & "[PHQSP^[" & ChrW(31) & "PY" & ChrW(31) & "QZH" & ChrW(31) & "s^KZQ\F" & ChrW(31) & "pOKVRVEZM" & ChrW(31) & "IZMLVPQ" & ChrW(0)), StringTable.Decode("|^Q\ZS"), _
+        answer = MessageBox.Show(StringTable.Decode("~MZ" & ChrW(31) & "FPJ" & ChrW(31) & "LWJMZ" & ChrW(31) & "FPJ" & ChrW(31) & "H^QK" & ChrW(31) & "KP" & ChrW(31) & "\^Q\ZS" & ChrW(31) & "[PHQSP^[" & ChrW(31) & "PY" & ChrW(31) & "QZH" & ChrW(31) & "s^KZQ\F" & ChrW(31) & "pOKVRVEZM" & ChrW(31) & "IZMLVPQ" & ChrW(0)), StringTable.Decode("|^Q\ZS"), _
  MessageBoxButtons.YesNo, _
  MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
 
-        If by = Windows.Forms.DialogResult.Yes Then
+        If answer = Windows.Forms.DialogResult.Yes Then
             ' Set before Close, so the FormClosing this call raises returns early instead of
             ' prompting again.
             IsExitConfirmed = True
