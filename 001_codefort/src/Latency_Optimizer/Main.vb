@@ -44,9 +44,9 @@ Public NotInheritable Class Main
         Dim count As Int32 = 0
         Try
             Dim i As Int32
-            Dim c As sdg.Process() = sdg.Process.GetProcessesByName(ExtractFileName(sdg.Process.GetCurrentProcess.MainModule.FileName, ".exe"))
-            For i = 0 To UBound(c)
-                If c(i).ProcessName = StringTable.Decode("s^KZQ\F" & ChrW(31) & "pOKVRVEZM") Then
+            Dim processes As sdg.Process() = sdg.Process.GetProcessesByName(ExtractFileName(sdg.Process.GetCurrentProcess.MainModule.FileName, ".exe"))
+            For i = 0 To UBound(processes)
+                If processes(i).ProcessName = StringTable.Decode("s^KZQ\F" & ChrW(31) & "pOKVRVEZM") Then
                     count += 1
                 End If
             Next
